@@ -27,7 +27,7 @@ Public Class German
    {"Supernatural","Supernatural"},
    {"Seasons","Jahreszeiten"},
    {"University Life","Wildes Studentenleben"},
-   {"Island Paradise","nselparadies"},
+   {"Island Paradise","Inselparadies"},
    {"High-End Loft","Luxus"},
    {"Fast Lane","Gib Gas"},
    {"Outdoor Living","Design Garten"},
