@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports Xunit
-
 ''' <summary>
 ''' Sets the game's Locale in the registry, as its installer would, then asks Localize.L.
 ''' These tests share that one value, so they stay in this class and xunit runs them in turn.
