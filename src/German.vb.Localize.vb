@@ -22,8 +22,6 @@ Partial Public Class Localize
       {"If you choose this mode, all custom content you install during playing time will be lost. Are you sure to continue?", "If you choose this mode, all custom content you install during playing time will be lost. Are you sure to continue?"}, _
        {"Please choose your save folder", "Please choose your save folder"}, _
        {"Save has been successfully loaded!", "Save has been successfully loaded!"},
-       {"Your user name is different from the profile's. Are you sure to continue?", "Your user name is different from the profile's. Are you sure to continue?"}, _
-       {"Save has been successfully loaded!", "Save has been successfully loaded!"}, _
       {"This folder doesn't have a proper config. Are you choosing wrong folder?", "This folder doesn't have a proper config. Are you choosing wrong folder?"}
       }
 

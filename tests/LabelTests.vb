@@ -13,4 +13,10 @@ Public Class LabelTests
         Assert.Equal(English.Localize.Keys, German.Localize.Keys)
         Assert.Equal(English.Localize.Keys, Chinese.Localize.Keys)
     End Sub
+
+    <Fact>
+    Public Sub NestedGermanMessageTableLoads()
+        Dim table = GetType(Localize).GetNestedType("German", Reflection.BindingFlags.NonPublic).GetField("Localize", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Assert.Equal("Attention", table.GetValue(Nothing)("Attention"))
+    End Sub
 End Class
