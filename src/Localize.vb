@@ -35,7 +35,8 @@ Public Partial Class Localize
             ' The key is opened read-only, and it is read again on every L call because nothing is
             ' cached.
             gameKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Sims\The Sims 3", False)
-            locale = gameKey.GetValue("Locale").ToString
+            locale = gameKey?.GetValue("Locale")?.ToString
+            gameKey?.Close()
             Return locale
         End Get
     End Property

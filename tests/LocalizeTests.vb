@@ -23,4 +23,12 @@ Public Class LocalizeTests
         SetGameLocale(locale)
         Assert.Equal("Profile has been successfully loaded!", Localize.L("Profile has been successfully loaded!"))
     End Sub
+
+    <Fact>
+    Public Sub MissingGameOrLocaleGivesTheMessageUnchanged()
+        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Sims\The Sims 3", False)
+        Assert.Equal("Please install The Sims 3", Localize.L("Please install The Sims 3"))
+        Registry.LocalMachine.CreateSubKey("SOFTWARE\Sims\The Sims 3").Close()
+        Assert.Equal("Please install The Sims 3", Localize.L("Please install The Sims 3"))
+    End Sub
 End Class
