@@ -10,14 +10,12 @@ Public Partial Class Localize
             ' Only the exact string "zh-TW" selects Chinese, so "zh-CN" or "de-DE" gets the
             ' English text.
             Case "zh-TW"''Chinese
-                Dim rtn As String
                 If (Chinese.Localize.Keys.Contains(value)) Then
-                    rtn = Language.Localize.Chinese.Localize(value)
+                    Return Chinese.Localize(value)
                 Else
                     ' A key missing from the table is returned unchanged.
-                    rtn = value
+                    Return value
                 End If
-                Return rtn
             Case "en-US"''English
                 Return value
             Case Else''Default to English
